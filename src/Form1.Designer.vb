@@ -226,7 +226,7 @@ Partial Class Form1
         'TrackBarZorder
         '
         Me.TrackBarZorder.Location = New System.Drawing.Point(693, 1)
-        Me.TrackBarZorder.Maximum = 100
+        Me.TrackBarZorder.Maximum = 200
         Me.TrackBarZorder.Minimum = 1
         Me.TrackBarZorder.Name = "TrackBarZorder"
         Me.TrackBarZorder.Size = New System.Drawing.Size(121, 45)
@@ -351,7 +351,7 @@ Partial Class Form1
         '
         'Timer2
         '
-        Me.Timer2.Interval = 1
+        Me.Timer2.Interval = 251
         '
         'TextBoxInfo
         '
