@@ -59,18 +59,19 @@ Public Class Form1Tests
             Raise(form, "OnPaint", New PaintEventArgs(g, form.ClientRectangle))
             Raise(form, "OnPaint", New PaintEventArgs(g, form.ClientRectangle))
             Dim x = form.Width / 2, y = form.Height / 2
-            Dim row = Enumerable.Range(0, picture.Width).Select(Function(px) picture.GetPixel(px, CInt(y)).ToArgb())
-            Dim column = Enumerable.Range(0, picture.Height).Select(Function(py) picture.GetPixel(CInt(x), py).ToArgb())
-            AssertNear(Where(row, Color.Blue), {x - 40, x - 20, x + 20, x + 40})
-            AssertNear(Where(column, Color.Blue), {y - 10, y - 5, y + 5, y + 10})
+            Dim row = Enumerable.Range(0, picture.Width).Select(Function(px) picture.GetPixel(px, CInt(y)).ToArgb()).ToArray()
+            Dim column = Enumerable.Range(0, picture.Height).Select(Function(py) picture.GetPixel(CInt(x), py).ToArgb()).ToArray()
+            AssertNear(PixelsOf(row, Color.Blue), {x - 40, x - 20, x + 20, x + 40})
+            AssertNear(PixelsOf(column, Color.Blue), {y - 10, y - 5, y + 5, y + 10})
             Assert.Equal(Color.DarkGray.ToArgb(), picture.GetPixel(CInt(x), CInt(y)).ToArgb())
             ' The crosshair reaches Size x Splay = 20 either way.
-            AssertNear(Where(column, Color.DarkGray).Take(1).Concat(Where(column, Color.DarkGray).Reverse().Take(1)), {y - 20, y + 20})
+            Dim grey = PixelsOf(column, Color.DarkGray)
+            AssertNear({grey.First(), grey.Last()}, {y - 20, y + 20})
         End Using
     End Sub
 
-    Private Shared Function Where(ByVal line As IEnumerable(Of Integer), ByVal colour As Color) As IEnumerable(Of Integer)
-        Return Enumerable.Range(0, line.Count()).Where(Function(i) line(i) = colour.ToArgb())
+    Private Shared Function PixelsOf(ByVal line As Integer(), ByVal colour As Color) As Integer()
+        Return Enumerable.Range(0, line.Length).Where(Function(i) line(i) = colour.ToArgb()).ToArray()
     End Function
 
     Private Shared Sub AssertNear(ByVal found As IEnumerable(Of Integer), ByVal expected As Double())
