@@ -19,6 +19,14 @@ Public Class Form1Tests
                            form.TextBoxSpeed.Text, form.TextBoxScale.Text, form.TextBoxZorder.Text)
     End Function
 
+    ' Sets the sliders in the boxes' order, from Size on.
+    Private Shared Sub Slide(ByVal form As Form1, ByVal ParamArray values As Integer())
+        Dim sliders = {form.TrackBarSize, form.TrackBarSplay, form.TrackBarStretch, form.TrackBarSkew, form.TrackBarSpeed, form.TrackBarScale, form.TrackBarZorder}
+        For i = 0 To values.Length - 1
+            sliders(i).Value = values(i)
+        Next
+    End Sub
+
     ' The swept sliders: Size, Splay, Stretch, Skew.
     Private Shared Function Swept(ByVal form As Form1) As Integer()
         Return {form.TrackBarSize.Value, form.TrackBarSplay.Value, form.TrackBarStretch.Value, form.TrackBarSkew.Value}
@@ -50,11 +58,7 @@ Public Class Form1Tests
     Public Sub RingsStandAroundTheCentreWithAGreyCrosshair()
         Using form = Open(), picture As New Bitmap(form.Width, form.Height), g = Graphics.FromImage(picture)
             ' Z Scale 2, Stretch 50 and Skew 100 make ring a 40a wide and 10a high; Z 2 x Z Scale centres it.
-            form.TrackBarSize.Value = 2
-            form.TrackBarSplay.Value = 10
-            form.TrackBarSkew.Value = 100
-            form.TrackBarScale.Value = 2
-            form.TrackBarZorder.Value = 4
+            Slide(form, 2, 10, 50, 100, 25, 2, 4)
             ' The crosshair takes the centre that the paint before it found.
             Raise(form, "OnPaint", New PaintEventArgs(g, form.ClientRectangle))
             Raise(form, "OnPaint", New PaintEventArgs(g, form.ClientRectangle))
@@ -91,13 +95,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub EachSliderSetsItsValue()
         Using form = Open()
-            form.TrackBarSize.Value = 7
-            form.TrackBarSplay.Value = 8
-            form.TrackBarStretch.Value = 9
-            form.TrackBarSkew.Value = 10
-            form.TrackBarSpeed.Value = 11
-            form.TrackBarScale.Value = 12
-            form.TrackBarZorder.Value = 13
+            Slide(form, 7, 8, 9, 10, 11, 12, 13)
             Assert.Equal("7 8 9 10 11 12 13", Boxes(form))
             Assert.Equal(501 - 110, form.Timer2.Interval)
         End Using
@@ -158,10 +156,7 @@ Public Class Form1Tests
     Public Sub LabelPausesASweepAndResumesItInItsDirection()
         Using form = Open()
             ' From here the first tick sends all four down: Size by its start direction, the others off their maximum.
-            form.TrackBarSize.Value = 10
-            form.TrackBarSplay.Value = 1000
-            form.TrackBarStretch.Value = 100
-            form.TrackBarSkew.Value = 100
+            Slide(form, 10, 1000, 100, 100)
             form.AutoButton.PerformClick()
             Raise(form.Timer2, "OnTick")
             For Each label In SweptLabels(form)
@@ -182,8 +177,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub ValueBoxTurnsASweepAroundAndAPausedOneStaysPaused()
         Using form = Open()
-            form.TrackBarSize.Value = 10
-            form.TrackBarSplay.Value = 10
+            Slide(form, 10, 10)
             form.AutoButton.PerformClick()
             For Each box In {form.TextBoxSize, form.TextBoxSplay, form.TextBoxStretch, form.TextBoxSkew}
                 Raise(box, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
@@ -216,19 +210,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub RecallBringsBackWhatMemoryStored()
         Using form = Open()
-            form.TrackBarSplay.Value = 5
-            form.TrackBarStretch.Value = 30
-            form.TrackBarSkew.Value = 70
-            form.TrackBarSpeed.Value = 40
-            form.TrackBarScale.Value = 3
-            form.TrackBarZorder.Value = 6
+            Slide(form, 1, 5, 30, 70, 40, 3, 6)
             form.Memory.PerformClick()
-            form.TrackBarSplay.Value = 15
-            form.TrackBarStretch.Value = 35
-            form.TrackBarSkew.Value = 75
-            form.TrackBarSpeed.Value = 45
-            form.TrackBarScale.Value = 8
-            form.TrackBarZorder.Value = 11
+            Slide(form, 1, 15, 35, 75, 45, 8, 11)
             form.Recall.PerformClick()
             Assert.Equal("1 5 30 70 40 3 6", Boxes(form))
             form.AutoButton.PerformClick()
